@@ -24,6 +24,6 @@ Friend Class LyricsFrm
 	End Sub
 	
 	Private Sub Image1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Image1.Click
-		ShellExecute(Me.Handle.ToInt32, "open", "http://www.hymnsite.example", vbNullString, vbNullString, 0)
+		ShellExecute(Me.Handle.ToInt32, "open", "http://www.hymnsite.example", "", "", 0)
 	End Sub
 End Class
