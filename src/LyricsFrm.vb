@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports VB = Microsoft.VisualBasic
 ''' <summary>
 ''' Shows four rows of twelve 60-pixel labels. Column n sits at x = 6 + 66n, so n = 11 lands at 732,
 ''' and rows step 68 pixels down from y = 31.
